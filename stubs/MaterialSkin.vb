@@ -58,6 +58,11 @@ Namespace MaterialSkin.Controls
 
     Public Class MaterialDivider
         Inherits Control
+
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+        End Sub
+
         Public Property Depth As Integer
         Public Property MouseState As MouseState
     End Class
