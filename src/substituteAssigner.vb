@@ -4,7 +4,8 @@ Public Class substituteAssigner
     Public Shared timeSlotIndex As Integer
     ''' <summary>
     ''' Field initializers run once per form instance, so these hold userDashboard's values as of
-    ''' construction; only timeSlotOfTheEmployee2 is re-read on Load.
+    ''' construction; timeSlotOfTheEmployee2, employeeToBeSubstituted and timeSlotDetails are
+    ''' re-read on Load, since the hidden form is reused for each substitution.
     ''' </summary>
     Dim employees As Object = userDashboard.employees
     Dim employeeTimeSlots As Object = userDashboard.employeeTimeSlots
@@ -26,6 +27,8 @@ Public Class substituteAssigner
 
     Public Sub substituteAssigner_Load(sender As Object, e As EventArgs) Handles Me.Load
         timeSlotOfTheEmployee2 = userDashboard.timeSlotOfTheEmployee
+        employeeToBeSubstituted = userDashboard.employeeToBeSubstituted
+        timeSlotDetails = userDashboard.timeSlotDetails
 
         ' Each cell starts as the employee's own username, so a slot with no substitution lists
         ' the employee as covering it. Upper bounds are inclusive, giving one extra row and

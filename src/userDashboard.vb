@@ -133,7 +133,7 @@ Public Class userDashboard
 
             'cycles through all the employees and extracts the date from it.
 
-            employees(i) = employees(i).Replace(Form1.localWorkingDirectory + "/employees\", "")
+            employees(i) = employees(i).Replace(Form1.localWorkingDirectory + "/employees" + IO.Path.DirectorySeparatorChar, "")
             ' employees(i) is now the bare file name, which serves as the employee ID everywhere.
             ' Each employee file holds a header line, the first name, then the second name.
             fileReader = My.Computer.FileSystem.OpenTextFileReader(Form1.localWorkingDirectory + "/employees/" + employees(i))
@@ -175,8 +175,9 @@ Public Class userDashboard
 
             'remove the filepath 
             For k = 0 To attendanceFiles.Length - 1
-                ' Strips the folder prefix so each name can be compared with today's key.
-                attendanceFiles(k) = attendanceFiles(k).Replace(Form1.localWorkingDirectory + "/attendance\", "")
+                ' Strips the folder prefix and the separator GetFiles puts after it ("\" on
+                ' Windows, "/" on Mono) so each name can be compared with today's key.
+                attendanceFiles(k) = attendanceFiles(k).Replace(Form1.localWorkingDirectory + "/attendance" + IO.Path.DirectorySeparatorChar, "")
             Next
 
 
@@ -384,8 +385,8 @@ Public Class userDashboard
 
         'remove the filepath 
         For j = 0 To recordFiles.Length - 1
-            ' This replace keeps the leading "\" on each entry, so below the names are joined
-            ' straight onto "/attendance" with no extra separator.
+            ' This replace keeps the leading separator on each entry, so below the names are
+            ' joined straight onto "/attendance" with no extra separator.
             recordFiles(j) = recordFiles(j).Replace(Form1.localWorkingDirectory + "/attendance", "")
         Next
 
@@ -423,7 +424,8 @@ Public Class userDashboard
             Next
 
 
-            For k = 0 To attendanceRecords.Length - 3
+            recordsCombo.Items.Clear()
+            For k = 0 To attendanceRecords.Length - 1
                 recordsCombo.Items.Add(attendanceRecords(k))
 
             Next
@@ -660,11 +662,12 @@ Public Class userDashboard
         Next
         Dim noOfPresents As Integer = noOfEmployees - noOfAbsents
 
+        Dim counter2 As Integer = 0
+        ' With nobody absent there is nothing to confirm, and the day is filed straight away.
+        Dim msgUserConfirmation As MsgBoxResult = vbYes
         If checklist = False Then
-
-            Dim counter2 As Integer = 0
-            Dim msgUserConfirmation As MsgBoxResult
             msgUserConfirmation = MsgBox("Are you sure that the following employees are absent ?" + Environment.NewLine + employeeIDs, vbQuestion + vbCritical + vbYesNo)
+        End If
 
             If msgUserConfirmation = vbYes Then
 
@@ -717,7 +720,6 @@ Public Class userDashboard
                 attendance.Controls.Clear()
                 userDashboard_Load(e, e)
             End If
-        End If
     End Sub
 
     Public Sub changeAttendance(sender As Object, e As EventArgs)
@@ -943,7 +945,7 @@ Public Class userDashboard
         Next
 
 
-        fileReader = My.Computer.FileSystem.OpenTextFileReader(Form1.localWorkingDirectory + "/attendance/" + recordFiles(recordsCombo.SelectedIndex + 2))
+        fileReader = My.Computer.FileSystem.OpenTextFileReader(Form1.localWorkingDirectory + "/attendance/" + recordFiles(recordsCombo.SelectedIndex))
 
         Dim dateOfAttendance As String
         Dim noOfPresentMembers As Integer
@@ -1176,7 +1178,7 @@ Public Class userDashboard
 
         'remove the filepath 
         For k = 0 To attendanceFiles.Length - 1
-            attendanceFiles(k) = attendanceFiles(k).Replace(Form1.localWorkingDirectory + "/attendance\", "")
+            attendanceFiles(k) = attendanceFiles(k).Replace(Form1.localWorkingDirectory + "/attendance" + IO.Path.DirectorySeparatorChar, "")
         Next
 
         'read the all the files
@@ -1450,7 +1452,11 @@ Public Class userDashboard
                         Dim substituteEmployee As String
                         substituteEmployee = fileReader.ReadLine()
                         'fetches the employeeIndex
+                        ' A redraw later in the same run finds the original's cell already holding
+                        ' the substitute's ID, and the substitute keeps the lesson it took then.
+                        If employeeTimeSlots(Array.IndexOf(employees, originalEmployee), Array.IndexOf(timeSlots, timeSlot)) <> substituteEmployee Then
                         employeeTimeSlots(Array.IndexOf(employees, substituteEmployee), Array.IndexOf(timeSlots, timeSlot)) = employeeTimeSlots(Array.IndexOf(employees, originalEmployee), Array.IndexOf(timeSlots, timeSlot))
+                        End If
 
                         If originalEmployee <> substituteEmployee Then
                             employeeTimeSlots(Array.IndexOf(employees, originalEmployee), Array.IndexOf(timeSlots, timeSlot)) = substituteEmployee
