@@ -563,7 +563,7 @@ Public Class userDashboard
                 monthString = "January"
 
             Case 2
-                monthString = "Febuary"
+                monthString = "February"
 
             Case 3
                 monthString = "March"
