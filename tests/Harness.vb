@@ -106,6 +106,7 @@ Friend Module Harness
         Directory.CreateDirectory(Path.Combine(dir, "attendance"))
         Directory.CreateDirectory(Path.Combine(dir, "explicitSchedule"))
         schoolApp.Form1.localWorkingDirectory = dir
+        schoolApp.My.MySettings.Default.explicitDate = ""
         Return dir
     End Function
 
