@@ -79,7 +79,7 @@ Public Class updateWizard
     Private Sub updateWizard_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         With updateFTP
-            .ServerAddress = "files.000webhost.com"
+            .ServerAddress = My.Settings.updateServerAddress
             .UserName = "<FTP_USERNAME>"
             .Password = "<FTP_PASSWORD>"
         End With
