@@ -23,8 +23,7 @@ Namespace EnterpriseDT.Net.Ftp
         End Sub
 
         Public Sub ChangeWorkingDirectory(directory As String)
-            If Not directory.EndsWith("/") Then directory &= "/"
-            workingDirectory = If(directory.StartsWith("/"), directory, workingDirectory & directory)
+            workingDirectory &= directory.TrimEnd("/"c) & "/"
         End Sub
 
         Public Sub DownloadFile(localPath As String, remoteFile As String)
