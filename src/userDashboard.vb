@@ -106,12 +106,15 @@ Public Class userDashboard
 
         '------------------------ LOGGING STARTS ------------------------ 
 
-        Using logRecord As New System.IO.StreamWriter(Form1.localWorkingDirectory + "/LOG", True)
-            logRecord.WriteLine(" ")
-            logRecord.WriteLine("---------------------------------")
-            logRecord.WriteLine("LOGGED IN : " & Date.Now)
-            logRecord.WriteLine("WAITING FOR LOGOUT FROM CLIENT")
-        End Using
+        ' Only the form's own Load opens a session; the rerun after SUBMIT passes EventArgs as sender.
+        If sender Is Me Then
+            Using logRecord As New System.IO.StreamWriter(Form1.localWorkingDirectory + "/LOG", True)
+                logRecord.WriteLine(" ")
+                logRecord.WriteLine("---------------------------------")
+                logRecord.WriteLine("LOGGED IN : " & Date.Now)
+                logRecord.WriteLine("WAITING FOR LOGOUT FROM CLIENT")
+            End Using
+        End If
 
         ' The order GetFiles returns here fixes each employee's index, which presence,
         ' employeeNames, employeeFirstName, employeeSecondName and employeeTimeSlots all share.
@@ -400,13 +403,15 @@ Public Class userDashboard
                 .Size = New Point(423, 40)
                 .Location = New Point(223, 123)
                 .Font = segoeUI22Light.Font
-
+                .Name = "NoRecordsYet"
             End With
             recordPage.Controls.Add(NoRecordsYet)
 
         Else
 
             Dim loopCounter As Integer = 0
+            ' A rerun after the first SUBMIT finds the label left from when there were no records.
+            recordPage.Controls.RemoveByKey("NoRecordsYet")
             recordsShowerLabel.Visible = True
             recordsCombo.Visible = True
             ReDim attendanceRecords(recordFiles.Length - 1)

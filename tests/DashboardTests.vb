@@ -78,6 +78,10 @@ Public Class DashboardTests
                  Dim lines = File.ReadAllLines(Path.Combine(dir, "attendance", TodayKey))
                  Assert.Equal({"4", "0", "4"}, lines.Skip(1).Take(3))
                  Assert.Equal(4, Marks(Dashboard().attendance).Where(Function(t) t = "Present").Count())
+                 ' The rebuild after SUBMIT is the same session, with the first record now listed.
+                 Assert.Single(File.ReadAllLines(Path.Combine(dir, "LOG")).Where(Function(l) l.StartsWith("LOGGED IN : ")))
+                 Assert.DoesNotContain("You haven't created any records...", Texts(Dashboard().recordPage))
+                 Assert.Equal(1, Dashboard().recordsCombo.Items.Count)
              End Sub)
     End Sub
 
