@@ -55,7 +55,7 @@ Public Class subSubstituteAssigner
         With nameLabel
             .Text = "Name"
             .Font = segoeUI11.Font
-            .Location = New Point(97, 115)
+            .Location = New Point(217, 115)
             .Size = New Point(49, 20)
         End With
 
@@ -63,7 +63,7 @@ Public Class subSubstituteAssigner
         With usernameLabel
             .Text = "Username"
             .Font = segoeUI11.Font
-            .Location = New Point(217, 115)
+            .Location = New Point(97, 115)
             .Size = New Point(75, 20)
         End With
 
@@ -109,7 +109,7 @@ Public Class subSubstituteAssigner
         Dim yForControlButtons = 138
 
         Dim xForTheSerialNumberLabel = 24
-        Dim yForTheSerialNumberLabel = 124
+        Dim yForTheSerialNumberLabel = 145
         Dim srnoOfTheLabel = 1
 
         ' Only employees whose cell for this slot reads "FREE" in any letter case, and who are
@@ -188,7 +188,7 @@ Public Class subSubstituteAssigner
         ' selects the same person in all three.
         y = Array.IndexOf(employees, x)
 
-        Dim ynResult = MsgBox("Assign " + x + " as a substitute for " + employeeToBeSubstituted + " at the time slot " + subSubstitute_timeSlotString + " ?", vbYesNo + vbCritical + vbQuestion, "CYLEREL OrganizeIT")
+        Dim ynResult = MsgBox("Assign " + x + " as a substitute for " + employeeToBeSubstituted + " at the time slot " + subSubstitute_timeSlotString + " ?", vbYesNo + vbQuestion, "CYLEREL OrganizeIT")
 
         If (ynResult = vbYes) Then
             'display the details of the substitute employee in labels on the substituteAssigner form

@@ -71,18 +71,18 @@ Public Class substituteAssigner
         timeSlotDetailsArray = timeSlotDetails.Split("-")
 
         classOfTheEmployeeLabel.Text = "Class : " + timeSlotDetailsArray(0)
-        classOfTheEmployeeLabel.Name = timeSlotDetails(0)
+        classOfTheEmployeeLabel.Name = timeSlotDetailsArray(0)
 
         dateTodayLabel.Text = DateTime.Now.Date
 
         roomOfTheEmployeeSlot.Text = "Room : " + timeSlotDetailsArray(3)
-        roomOfTheEmployeeSlot.Name = timeSlotDetails(3)
+        roomOfTheEmployeeSlot.Name = timeSlotDetailsArray(3)
 
         floorOfTheEmployeeSlot.Text = "Floor : " + timeSlotDetailsArray(2)
-        floorOfTheEmployeeSlot.Name = timeSlotDetails(2)
+        floorOfTheEmployeeSlot.Name = timeSlotDetailsArray(2)
 
         workOfTheEmployeeLabel.Text = "Work : " + timeSlotDetailsArray(1)
-        workOfTheEmployeeLabel.Name = timeSlotDetails(1)
+        workOfTheEmployeeLabel.Name = timeSlotDetailsArray(1)
 
 
         substituteNameLabel.Visible = False
@@ -140,9 +140,10 @@ Public Class substituteAssigner
             Dim tempNumberOfEmployees As Integer
             tempNumberOfEmployees = fileReader.ReadLine()
 
-            ' ReDim without Preserve discards the cell set above, which is why it is applied again
-            ' after reading.
-            ReDim substituteEmployees(0 To tempNumberOfEmployees, 0 To tempNumberOfTimeSlots)
+            ' The grid keeps the current lists' size and the cells Load gave it, since employees
+            ' or slots may have come or gone since the file was written; the chosen cell is
+            ' applied again after reading, over whatever the file held for it.
+            ReDim Preserve substituteEmployees(0 To employees.length, 0 To timeSlots.length)
 
             For x = 0 To tempNumberOfTimeSlots
                 Dim tempTimeSlot As String
@@ -154,8 +155,10 @@ Public Class substituteAssigner
                     tempSubstituteEmployee = fileReader.ReadLine()
 
                     ' Cells are placed by name, not file position. A name missing from the current
-                    ' lists gives -1 and the assignment throws.
-                    substituteEmployees(Array.IndexOf(employees, tempEmployee), Array.IndexOf(timeSlots, tempTimeSlot)) = tempSubstituteEmployee
+                    ' lists is dropped.
+                    If Array.IndexOf(employees, tempEmployee) <> -1 And Array.IndexOf(timeSlots, tempTimeSlot) <> -1 Then
+                        substituteEmployees(Array.IndexOf(employees, tempEmployee), Array.IndexOf(timeSlots, tempTimeSlot)) = tempSubstituteEmployee
+                    End If
                 Next
             Next
 
@@ -166,11 +169,11 @@ Public Class substituteAssigner
             IO.File.Create(Form1.localWorkingDirectory + "/explicitSchedule/" + todayDate).Dispose()
 
             fileWriter = My.Computer.FileSystem.OpenTextFileWriter(Form1.localWorkingDirectory + "/explicitSchedule/" + todayDate, False)
-            fileWriter.WriteLine(tempNumberOfTimeSlots)
-            fileWriter.WriteLine(tempNumberOfEmployees)
-            For x = 0 To tempNumberOfTimeSlots
+            fileWriter.WriteLine(timeSlots.length - 1)
+            fileWriter.WriteLine(employees.length - 1)
+            For x = 0 To timeSlots.length - 1
                 fileWriter.WriteLine(timeSlots(x))
-                For y = 0 To tempNumberOfEmployees
+                For y = 0 To employees.length - 1
                     fileWriter.WriteLine(employees(y))
                     ' For a duplicated username this looks up its first occurrence.
                     fileWriter.WriteLine(substituteEmployees(Array.IndexOf(employees, employees(y)), Array.IndexOf(timeSlots, timeSlots(x))))

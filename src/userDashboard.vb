@@ -1452,20 +1452,21 @@ Public Class userDashboard
 
                         ' The substitute's cell takes the original's lesson. When the two differ,
                         ' the original's cell is overwritten with the substitute's ID and flagged.
-                        ' An ID or slot name that isn't found gives index -1, and the assignment
-                        ' throws.
+                        ' A pair naming an ID or slot no longer in the current lists is skipped.
                         Dim substituteEmployee As String
                         substituteEmployee = fileReader.ReadLine()
                         'fetches the employeeIndex
-                        ' A redraw later in the same run finds the original's cell already holding
-                        ' the substitute's ID, and the substitute keeps the lesson it took then.
-                        If employeeTimeSlots(Array.IndexOf(employees, originalEmployee), Array.IndexOf(timeSlots, timeSlot)) <> substituteEmployee Then
-                        employeeTimeSlots(Array.IndexOf(employees, substituteEmployee), Array.IndexOf(timeSlots, timeSlot)) = employeeTimeSlots(Array.IndexOf(employees, originalEmployee), Array.IndexOf(timeSlots, timeSlot))
-                        End If
+                        If Array.IndexOf(employees, originalEmployee) <> -1 And Array.IndexOf(employees, substituteEmployee) <> -1 And Array.IndexOf(timeSlots, timeSlot) <> -1 Then
+                            ' A redraw later in the same run finds the original's cell already holding
+                            ' the substitute's ID, and the substitute keeps the lesson it took then.
+                            If employeeTimeSlots(Array.IndexOf(employees, originalEmployee), Array.IndexOf(timeSlots, timeSlot)) <> substituteEmployee Then
+                                employeeTimeSlots(Array.IndexOf(employees, substituteEmployee), Array.IndexOf(timeSlots, timeSlot)) = employeeTimeSlots(Array.IndexOf(employees, originalEmployee), Array.IndexOf(timeSlots, timeSlot))
+                            End If
 
-                        If originalEmployee <> substituteEmployee Then
-                            employeeTimeSlots(Array.IndexOf(employees, originalEmployee), Array.IndexOf(timeSlots, timeSlot)) = substituteEmployee
-                            isSubstituted(Array.IndexOf(employees, originalEmployee), Array.IndexOf(timeSlots, timeSlot)) = True
+                            If originalEmployee <> substituteEmployee Then
+                                employeeTimeSlots(Array.IndexOf(employees, originalEmployee), Array.IndexOf(timeSlots, timeSlot)) = substituteEmployee
+                                isSubstituted(Array.IndexOf(employees, originalEmployee), Array.IndexOf(timeSlots, timeSlot)) = True
+                            End If
                         End If
 
                     Next

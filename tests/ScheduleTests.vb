@@ -35,9 +35,10 @@ Public Class ScheduleTests
         Return result
     End Function
 
-    Private Shared Sub Assign(absent As String, slot As String, substitute As String, fullName As String)
+    Private Shared Sub Assign(absent As String, slot As String, substitute As String, fullName As String, work As String)
         ClickOn(Icon(absent & "_" & slot))
         Assert.Equal("Name : " & fullName, Forms.substituteAssigner.employeeNameLabel.Text)
+        Assert.Equal("Work : " & work, Forms.substituteAssigner.workOfTheEmployeeLabel.Text)
         Forms.substituteAssigner.substituteAssignButton.PerformClick()
         AnswerMessageBoxes("Yes", "OK")
         Forms.subSubstituteAssigner.Controls.OfType(Of Button)().First(Function(b) b.Name = substitute).PerformClick()
@@ -102,7 +103,7 @@ Public Class ScheduleTests
                  Dim dir = FreshData()
                  LogIn()
                  FileWithTwoAbsent()
-                 Assign("jsmith", "08:00", "kbrown", "John Smith")
+                 Assign("jsmith", "08:00", "kbrown", "John Smith", "Math")
                  Assert.Equal(TodayKey, schoolApp.My.MySettings.Default.explicitDate)
                  Dim pairs = Explicit(dir)
                  Assert.Equal({"08:00", "09:00", "10:00", "11:00"}, pairs.Keys)
@@ -113,7 +114,7 @@ Public Class ScheduleTests
                  ClickOn(Icon("kbrown"))
                  Assert.Equal("This employee has been substituted by : Kevin Brown (kbrown)", shown.Single())
 
-                 Assign("mjones", "09:00", "lwhite", "Mary Jones")
+                 Assign("mjones", "09:00", "lwhite", "Mary Jones", "English")
                  pairs = Explicit(dir)
                  Assert.Equal("kbrown", pairs("08:00")("jsmith"))
                  Assert.Equal("lwhite", pairs("09:00")("mjones"))
@@ -129,6 +130,30 @@ Public Class ScheduleTests
                      Assert.Equal("B-English-1-05", Cells("lwhite")(1).Text)
                      Assert.NotNull(Icon("lwhite"))
                  Next
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TodaysSubstitutionsFileFollowsTheEmployeesAsTheyAreNow()
+        OnUi(Sub()
+                 Dim dir = FreshData()
+                 ' Written before lwhite and mjones joined, and before rgreen left.
+                 Dim written As New List(Of String) From {"3", "2"}
+                 For Each slot In {"08:00", "09:00", "10:00", "11:00"}
+                     written.Add(slot)
+                     For Each id In {"jsmith", "kbrown", "rgreen"}
+                         written.AddRange({id, If(id = "rgreen", "kbrown", id)})
+                     Next
+                 Next
+                 File.WriteAllLines(Path.Combine(dir, "explicitSchedule", TodayKey), written)
+                 schoolApp.My.MySettings.Default.explicitDate = TodayKey
+                 LogIn()
+                 FileWithTwoAbsent()
+                 Assign("jsmith", "08:00", "kbrown", "John Smith", "Math")
+                 Dim pairs = Explicit(dir)
+                 Assert.Equal({"jsmith", "kbrown", "lwhite", "mjones"}, pairs("11:00").Keys.OrderBy(Function(id) id))
+                 Assert.Equal("kbrown", pairs("08:00")("jsmith"))
+                 Assert.Equal("mjones", pairs("08:00")("mjones"))
              End Sub)
     End Sub
 End Class
