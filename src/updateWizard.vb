@@ -29,15 +29,23 @@ Public Class updateWizard
     Private Sub updateCheckTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles updateCheckTimer.Tick
         updateCheckTimer.Enabled = False
 
-        updateFTP.ChangeWorkingDirectory("organizeIT/")
-        updateFTP.DownloadFile(Environment.ExpandEnvironmentVariables("%TEMP%") & "/organizeITlatestVersion", "latestVersion")
-        updateFTP.DownloadFile(Environment.ExpandEnvironmentVariables("%TEMP%") & "/OrganizeITupdateChangeLog", "changelog")
+        ' An unreachable server or a missing file is reported here, and GO BACK is offered.
+        Try
+            updateFTP.ChangeWorkingDirectory("organizeIT/")
+            updateFTP.DownloadFile(Environment.ExpandEnvironmentVariables("%TEMP%") & "/organizeITlatestVersion", "latestVersion")
+            updateFTP.DownloadFile(Environment.ExpandEnvironmentVariables("%TEMP%") & "/OrganizeITupdateChangeLog", "changelog")
+        Catch
+            loadingIcon.Visible = False
+            updateCheckerLabel.Text = "Unable to check for updates"
+            goBackButton.Visible = True
+            Return
+        End Try
 
         fileReader = My.Computer.FileSystem.OpenTextFileReader(Environment.ExpandEnvironmentVariables("%TEMP%") & "/organizeITlatestVersion")
         Dim VERSION = fileReader.ReadLine
         updateBuildDate = fileReader.ReadLine
         fileReader.Close()
-        Double.TryParse(VERSION, latestVersion)
+        Double.TryParse(VERSION, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, latestVersion)
 
         fileReader = My.Computer.FileSystem.OpenTextFileReader(Environment.ExpandEnvironmentVariables("%TEMP%") & "/OrganizeITupdateChangeLog")
         Dim changeLogLines As Integer = fileReader.ReadLine
@@ -84,7 +92,11 @@ Public Class updateWizard
             .Password = "<FTP_PASSWORD>"
         End With
 
-        updateFTP.Connect()
+        ' A failed connection is left to the check on the timer's tick, which reports it.
+        Try
+            updateFTP.Connect()
+        Catch
+        End Try
 
 
     End Sub

@@ -8,6 +8,14 @@ Public Class UpdateTests
     Private Shared Function CheckWithServedVersion(version As String) As schoolApp.updateWizard
         schoolApp.My.MySettings.Default("updateServerAddress") = "127.0.0.1:2121"
         File.WriteAllLines(Path.Combine(Environment.GetEnvironmentVariable("FTP_ROOT"), "organizeIT", "latestVersion"), {version, "15/12/2026"})
+        Dim wizard = OpenWizard()
+        Dim temp = Environment.ExpandEnvironmentVariables("%TEMP%")
+        Assert.False(File.Exists(temp & "/organizeITlatestVersion"))
+        Assert.False(File.Exists(temp & "/OrganizeITupdateChangeLog"))
+        Return wizard
+    End Function
+
+    Private Shared Function OpenWizard() As schoolApp.updateWizard
         FreshData()
         LogIn()
         Forms.userDashboard.MaterialTabControl1.SelectedTab = Forms.userDashboard.userSettings
@@ -16,9 +24,6 @@ Public Class UpdateTests
         Assert.True(wizard.Visible)
         Assert.False(Forms.userDashboard.Visible)
         PumpUntil(Function() wizard.goBackButton.Visible, 20000)
-        Dim temp = Environment.ExpandEnvironmentVariables("%TEMP%")
-        Assert.False(File.Exists(temp & "/organizeITlatestVersion"))
-        Assert.False(File.Exists(temp & "/OrganizeITupdateChangeLog"))
         Return wizard
     End Function
 
@@ -42,6 +47,19 @@ Public Class UpdateTests
                  Dim wizard = CheckWithServedVersion("1")
                  Assert.Equal("The latest updates are already installed", wizard.updateStatusLabel.Text)
                  Assert.False(wizard.installUpdateButton.Visible)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnUnreachableServerIsReportedAndGoBackReturns()
+        OnUi(Sub()
+                 ' Nothing listens on the discard port of this machine.
+                 schoolApp.My.MySettings.Default("updateServerAddress") = "127.0.0.1:9"
+                 Dim wizard = OpenWizard()
+                 Assert.Equal("Unable to check for updates", wizard.updateCheckerLabel.Text)
+                 Assert.False(wizard.updateStatusLabel.Visible)
+                 wizard.goBackButton.PerformClick()
+                 Assert.True(Forms.userDashboard.Visible)
              End Sub)
     End Sub
 End Class
