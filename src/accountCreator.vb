@@ -429,7 +429,7 @@ Public Class accountCreator
                     If timeSlotTo.Length > 0 And timeSlotFrom.Length > 0 Then
                         If timeSlotFrom.IndexOf(" ") <> -1 Or timeSlotTo.IndexOf(" ") <> -1 Then
                             isError = True
-                            errors &= "A time Slot must not have spaces... Please reEnter the timeSlot No. " & i & Environment.NewLine
+                            errors &= "A time Slot must not have spaces... Please reEnter the timeSlot No. " & i + 1 & Environment.NewLine
                         End If
                     Else
                         isError = True

@@ -63,7 +63,7 @@ Public Class AccountWizardTests
                  shown = AnswerMessageBoxes()
                  ClickOn(wizard.nextPictureBox)
                  Assert.Contains("Please fill up all the timeSlot fields properly", shown.Single())
-                 Assert.Contains("A time Slot must not have spaces... Please reEnter the timeSlot No. 1", shown.Single())
+                 Assert.Contains("A time Slot must not have spaces... Please reEnter the timeSlot No. 2", shown.Single())
              End Sub)
     End Sub
 End Class
