@@ -24,7 +24,7 @@ Partial Class Form1
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.createNewAccount = New MaterialSkin.Controls.MaterialFlatButton()
-        Me.MaterialFlatButton1 = New MaterialSkin.Controls.MaterialFlatButton()
+        Me.exitButton = New MaterialSkin.Controls.MaterialFlatButton()
         Me.userPassword = New MaterialSkin.Controls.MaterialSingleLineTextField()
         Me.userUsername = New MaterialSkin.Controls.MaterialSingleLineTextField()
         Me.userLogin = New MaterialSkin.Controls.MaterialFlatButton()
@@ -51,21 +51,21 @@ Partial Class Form1
         Me.createNewAccount.Text = "Create A New Account"
         Me.createNewAccount.UseVisualStyleBackColor = True
         '
-        'MaterialFlatButton1
+        'exitButton
         '
-        Me.MaterialFlatButton1.AutoSize = True
-        Me.MaterialFlatButton1.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.MaterialFlatButton1.Depth = 0
-        Me.MaterialFlatButton1.Icon = Nothing
-        Me.MaterialFlatButton1.Location = New System.Drawing.Point(721, 74)
-        Me.MaterialFlatButton1.Margin = New System.Windows.Forms.Padding(4, 6, 4, 6)
-        Me.MaterialFlatButton1.MouseState = MaterialSkin.MouseState.HOVER
-        Me.MaterialFlatButton1.Name = "MaterialFlatButton1"
-        Me.MaterialFlatButton1.Primary = False
-        Me.MaterialFlatButton1.Size = New System.Drawing.Size(50, 36)
-        Me.MaterialFlatButton1.TabIndex = 25
-        Me.MaterialFlatButton1.Text = "EXIT"
-        Me.MaterialFlatButton1.UseVisualStyleBackColor = True
+        Me.exitButton.AutoSize = True
+        Me.exitButton.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.exitButton.Depth = 0
+        Me.exitButton.Icon = Nothing
+        Me.exitButton.Location = New System.Drawing.Point(721, 74)
+        Me.exitButton.Margin = New System.Windows.Forms.Padding(4, 6, 4, 6)
+        Me.exitButton.MouseState = MaterialSkin.MouseState.HOVER
+        Me.exitButton.Name = "exitButton"
+        Me.exitButton.Primary = False
+        Me.exitButton.Size = New System.Drawing.Size(50, 36)
+        Me.exitButton.TabIndex = 25
+        Me.exitButton.Text = "EXIT"
+        Me.exitButton.UseVisualStyleBackColor = True
         '
         'userPassword
         '
@@ -170,7 +170,7 @@ Partial Class Form1
         Me.ClientSize = New System.Drawing.Size(775, 350)
         Me.ControlBox = False
         Me.Controls.Add(Me.createNewAccount)
-        Me.Controls.Add(Me.MaterialFlatButton1)
+        Me.Controls.Add(Me.exitButton)
         Me.Controls.Add(Me.userPassword)
         Me.Controls.Add(Me.userUsername)
         Me.Controls.Add(Me.userLogin)
@@ -185,7 +185,7 @@ Partial Class Form1
 
     End Sub
     Friend WithEvents createNewAccount As MaterialSkin.Controls.MaterialFlatButton
-    Friend WithEvents MaterialFlatButton1 As MaterialSkin.Controls.MaterialFlatButton
+    Friend WithEvents exitButton As MaterialSkin.Controls.MaterialFlatButton
     Friend WithEvents userPassword As MaterialSkin.Controls.MaterialSingleLineTextField
     Friend WithEvents userUsername As MaterialSkin.Controls.MaterialSingleLineTextField
     Friend WithEvents userLogin As MaterialSkin.Controls.MaterialFlatButton

@@ -16,24 +16,24 @@ Public Class Form1
     Public Shared userYearOfJoin As String
 
     Public Sub fade_in()
-        Dim intervalo As Double
-        intervalo = 0
+        Dim scale As Double
+        scale = 0
         Do
-            MyBase.Opacity = intervalo
+            MyBase.Opacity = scale
             Me.Refresh()
             System.Threading.Thread.Sleep(15)
-            intervalo += 0.1
-        Loop While intervalo <= 1.1
+            scale += 0.1
+        Loop While scale <= 1.1
     End Sub
     Public Sub fade_out()
-        Dim intervalo2 As Integer
-        intervalo2 = 90
+        Dim scale As Integer
+        scale = 90
         Do
-            MyBase.Opacity = intervalo2 / 100
+            MyBase.Opacity = scale / 100
             Me.Refresh()
             System.Threading.Thread.Sleep(15)
-            intervalo2 += -10
-        Loop While intervalo2 >= 10
+            scale += -10
+        Loop While scale >= 10
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -112,7 +112,7 @@ Public Class Form1
         userDashboard.Visible = True
     End Sub
 
-    Private Sub MaterialFlatButton1_Click(sender As Object, e As EventArgs) Handles MaterialFlatButton1.Click
+    Private Sub exitButton_Click(sender As Object, e As EventArgs) Handles exitButton.Click
         fade_out()
         splashScreen.Close()
     End Sub

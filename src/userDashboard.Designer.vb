@@ -25,12 +25,12 @@ Partial Class userDashboard
         Me.components = New System.ComponentModel.Container()
         Me.attendance = New System.Windows.Forms.TabPage()
         Me.userSettings = New System.Windows.Forms.TabPage()
-        Me.MaterialFlatButton1 = New MaterialSkin.Controls.MaterialFlatButton()
+        Me.aboutMeButton = New MaterialSkin.Controls.MaterialFlatButton()
         Me.updateChecker = New MaterialSkin.Controls.MaterialFlatButton()
-        Me.MaterialFlatButton2 = New MaterialSkin.Controls.MaterialFlatButton()
+        Me.deleteAccountButton = New MaterialSkin.Controls.MaterialFlatButton()
         Me.recordsCombo = New System.Windows.Forms.ComboBox()
         Me.scheduleTab = New System.Windows.Forms.TabPage()
-        Me.MaterialFlatButton4 = New MaterialSkin.Controls.MaterialFlatButton()
+        Me.editScheduleButton = New MaterialSkin.Controls.MaterialFlatButton()
         Me.segoeUI11 = New System.Windows.Forms.Label()
         Me.Label16 = New System.Windows.Forms.Label()
         Me.recordPage = New System.Windows.Forms.TabPage()
@@ -65,8 +65,8 @@ Partial Class userDashboard
         '
         Me.userSettings.BackColor = System.Drawing.Color.White
         Me.userSettings.Controls.Add(Me.updateChecker)
-        Me.userSettings.Controls.Add(Me.MaterialFlatButton1)
-        Me.userSettings.Controls.Add(Me.MaterialFlatButton2)
+        Me.userSettings.Controls.Add(Me.aboutMeButton)
+        Me.userSettings.Controls.Add(Me.deleteAccountButton)
         Me.userSettings.Font = New System.Drawing.Font("Segoe UI Light", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.userSettings.Location = New System.Drawing.Point(4, 22)
         Me.userSettings.Name = "userSettings"
@@ -75,21 +75,21 @@ Partial Class userDashboard
         Me.userSettings.TabIndex = 1
         Me.userSettings.Text = "Settings"
         '
-        'MaterialFlatButton1
+        'aboutMeButton
         '
-        Me.MaterialFlatButton1.AutoSize = True
-        Me.MaterialFlatButton1.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.MaterialFlatButton1.Depth = 0
-        Me.MaterialFlatButton1.Icon = Nothing
-        Me.MaterialFlatButton1.Location = New System.Drawing.Point(13, 30)
-        Me.MaterialFlatButton1.Margin = New System.Windows.Forms.Padding(4, 6, 4, 6)
-        Me.MaterialFlatButton1.MouseState = MaterialSkin.MouseState.HOVER
-        Me.MaterialFlatButton1.Name = "MaterialFlatButton1"
-        Me.MaterialFlatButton1.Primary = False
-        Me.MaterialFlatButton1.Size = New System.Drawing.Size(89, 36)
-        Me.MaterialFlatButton1.TabIndex = 2
-        Me.MaterialFlatButton1.Text = "ABOUT ME"
-        Me.MaterialFlatButton1.UseVisualStyleBackColor = True
+        Me.aboutMeButton.AutoSize = True
+        Me.aboutMeButton.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.aboutMeButton.Depth = 0
+        Me.aboutMeButton.Icon = Nothing
+        Me.aboutMeButton.Location = New System.Drawing.Point(13, 30)
+        Me.aboutMeButton.Margin = New System.Windows.Forms.Padding(4, 6, 4, 6)
+        Me.aboutMeButton.MouseState = MaterialSkin.MouseState.HOVER
+        Me.aboutMeButton.Name = "aboutMeButton"
+        Me.aboutMeButton.Primary = False
+        Me.aboutMeButton.Size = New System.Drawing.Size(89, 36)
+        Me.aboutMeButton.TabIndex = 2
+        Me.aboutMeButton.Text = "ABOUT ME"
+        Me.aboutMeButton.UseVisualStyleBackColor = True
         '
         'updateChecker
         '
@@ -107,22 +107,22 @@ Partial Class userDashboard
         Me.updateChecker.Text = "Check For Updates"
         Me.updateChecker.UseVisualStyleBackColor = True
         '
-        'MaterialFlatButton2
+        'deleteAccountButton
         '
-        Me.MaterialFlatButton2.AutoSize = True
-        Me.MaterialFlatButton2.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.MaterialFlatButton2.BackColor = System.Drawing.Color.White
-        Me.MaterialFlatButton2.Depth = 0
-        Me.MaterialFlatButton2.Icon = Nothing
-        Me.MaterialFlatButton2.Location = New System.Drawing.Point(13, 78)
-        Me.MaterialFlatButton2.Margin = New System.Windows.Forms.Padding(4, 6, 4, 6)
-        Me.MaterialFlatButton2.MouseState = MaterialSkin.MouseState.HOVER
-        Me.MaterialFlatButton2.Name = "MaterialFlatButton2"
-        Me.MaterialFlatButton2.Primary = False
-        Me.MaterialFlatButton2.Size = New System.Drawing.Size(175, 36)
-        Me.MaterialFlatButton2.TabIndex = 3
-        Me.MaterialFlatButton2.Text = "Delete Your Account"
-        Me.MaterialFlatButton2.UseVisualStyleBackColor = False
+        Me.deleteAccountButton.AutoSize = True
+        Me.deleteAccountButton.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.deleteAccountButton.BackColor = System.Drawing.Color.White
+        Me.deleteAccountButton.Depth = 0
+        Me.deleteAccountButton.Icon = Nothing
+        Me.deleteAccountButton.Location = New System.Drawing.Point(13, 78)
+        Me.deleteAccountButton.Margin = New System.Windows.Forms.Padding(4, 6, 4, 6)
+        Me.deleteAccountButton.MouseState = MaterialSkin.MouseState.HOVER
+        Me.deleteAccountButton.Name = "deleteAccountButton"
+        Me.deleteAccountButton.Primary = False
+        Me.deleteAccountButton.Size = New System.Drawing.Size(175, 36)
+        Me.deleteAccountButton.TabIndex = 3
+        Me.deleteAccountButton.Text = "Delete Your Account"
+        Me.deleteAccountButton.UseVisualStyleBackColor = False
         '
         'recordsCombo
         '
@@ -139,7 +139,7 @@ Partial Class userDashboard
         '
         Me.scheduleTab.AutoScroll = True
         Me.scheduleTab.BackColor = System.Drawing.Color.White
-        Me.scheduleTab.Controls.Add(Me.MaterialFlatButton4)
+        Me.scheduleTab.Controls.Add(Me.editScheduleButton)
         Me.scheduleTab.Location = New System.Drawing.Point(4, 22)
         Me.scheduleTab.Name = "scheduleTab"
         Me.scheduleTab.Padding = New System.Windows.Forms.Padding(3)
@@ -147,22 +147,22 @@ Partial Class userDashboard
         Me.scheduleTab.TabIndex = 2
         Me.scheduleTab.Text = "Schedule"
         '
-        'MaterialFlatButton4
+        'editScheduleButton
         '
-        Me.MaterialFlatButton4.AutoSize = True
-        Me.MaterialFlatButton4.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.MaterialFlatButton4.Depth = 0
-        Me.MaterialFlatButton4.Icon = Nothing
-        Me.MaterialFlatButton4.Location = New System.Drawing.Point(816, 22)
-        Me.MaterialFlatButton4.Margin = New System.Windows.Forms.Padding(4, 6, 4, 6)
-        Me.MaterialFlatButton4.MouseState = MaterialSkin.MouseState.HOVER
-        Me.MaterialFlatButton4.Name = "MaterialFlatButton4"
-        Me.MaterialFlatButton4.Primary = False
-        Me.MaterialFlatButton4.Size = New System.Drawing.Size(121, 36)
-        Me.MaterialFlatButton4.TabIndex = 0
-        Me.MaterialFlatButton4.Text = "Edit Schedule"
-        Me.MaterialFlatButton4.UseVisualStyleBackColor = True
-        Me.MaterialFlatButton4.Visible = False
+        Me.editScheduleButton.AutoSize = True
+        Me.editScheduleButton.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.editScheduleButton.Depth = 0
+        Me.editScheduleButton.Icon = Nothing
+        Me.editScheduleButton.Location = New System.Drawing.Point(816, 22)
+        Me.editScheduleButton.Margin = New System.Windows.Forms.Padding(4, 6, 4, 6)
+        Me.editScheduleButton.MouseState = MaterialSkin.MouseState.HOVER
+        Me.editScheduleButton.Name = "editScheduleButton"
+        Me.editScheduleButton.Primary = False
+        Me.editScheduleButton.Size = New System.Drawing.Size(121, 36)
+        Me.editScheduleButton.TabIndex = 0
+        Me.editScheduleButton.Text = "Edit Schedule"
+        Me.editScheduleButton.UseVisualStyleBackColor = True
+        Me.editScheduleButton.Visible = False
         '
         'segoeUI11
         '
@@ -347,8 +347,8 @@ Partial Class userDashboard
     Friend WithEvents attendance As TabPage
     Friend WithEvents userSettings As TabPage
     Friend WithEvents updateChecker As MaterialSkin.Controls.MaterialFlatButton
-    Friend WithEvents MaterialFlatButton2 As MaterialSkin.Controls.MaterialFlatButton
-    Friend WithEvents MaterialFlatButton1 As MaterialSkin.Controls.MaterialFlatButton
+    Friend WithEvents deleteAccountButton As MaterialSkin.Controls.MaterialFlatButton
+    Friend WithEvents aboutMeButton As MaterialSkin.Controls.MaterialFlatButton
     Friend WithEvents recordsCombo As ComboBox
     Friend WithEvents scheduleTab As TabPage
     Friend WithEvents segoeUI11 As Label
@@ -364,5 +364,5 @@ Partial Class userDashboard
     Friend WithEvents productSans15 As Label
     Friend WithEvents dateAndClockTimer As Timer
     Friend WithEvents MaterialTabSelector1 As MaterialSkin.Controls.MaterialTabSelector
-    Friend WithEvents MaterialFlatButton4 As MaterialSkin.Controls.MaterialFlatButton
+    Friend WithEvents editScheduleButton As MaterialSkin.Controls.MaterialFlatButton
 End Class

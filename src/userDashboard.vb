@@ -753,7 +753,7 @@ Public Class userDashboard
 
     End Sub
 
-    Private Sub MaterialFlatButton1_Click(sender As Object, e As EventArgs) Handles MaterialFlatButton1.Click
+    Private Sub aboutMeButton_Click(sender As Object, e As EventArgs) Handles aboutMeButton.Click
 
         Me.Visible = False
         aboutMe.Visible = True
@@ -1590,7 +1590,7 @@ Public Class userDashboard
     End Sub
 
 
-    Private Sub MaterialFlatButton4_Click(sender As Object, e As EventArgs) Handles MaterialFlatButton4.Click
+    Private Sub editScheduleButton_Click(sender As Object, e As EventArgs) Handles editScheduleButton.Click
         MsgBox("Coming Soon!")
     End Sub
 End Class

@@ -19,7 +19,7 @@ Public Class LoginTests
                  Dim splash = Forms.splashScreen
                  splash.Show()
                  PumpUntil(Function() Forms.Form1.Visible)
-                 Forms.Form1.MaterialFlatButton1.PerformClick()
+                 Forms.Form1.exitButton.PerformClick()
                  Assert.True(splash.IsDisposed)
              End Sub)
     End Sub
@@ -55,7 +55,7 @@ Public Class LoginTests
                  FreshData()
                  LogIn()
                  Forms.userDashboard.MaterialTabControl1.SelectedTab = Forms.userDashboard.userSettings
-                 Forms.userDashboard.MaterialFlatButton1.PerformClick()
+                 Forms.userDashboard.aboutMeButton.PerformClick()
                  Dim about = Forms.aboutMe
                  Assert.True(about.Visible)
                  Assert.False(Forms.userDashboard.Visible)
