@@ -102,7 +102,7 @@ Public Class userDashboard
         Dim i As Integer
         Dim j As Integer
         Dim k As Integer
-        Dim nameOfEmployee As String
+        Dim fileHeader As String
 
         '------------------------ LOGGING STARTS ------------------------ 
 
@@ -140,7 +140,7 @@ Public Class userDashboard
             ' employees(i) is now the bare file name, which serves as the employee ID everywhere.
             ' Each employee file holds a header line, the first name, then the second name.
             fileReader = My.Computer.FileSystem.OpenTextFileReader(Form1.localWorkingDirectory + "/employees/" + employees(i))
-            nameOfEmployee = fileReader.ReadLine()
+            fileHeader = fileReader.ReadLine()
 
             employeeFirstName(i) = fileReader.ReadLine()
             employeeSecondName(i) = fileReader.ReadLine()
@@ -215,9 +215,7 @@ Public Class userDashboard
                 'Total Number of Candidates STARTS
                 Dim totalNoOfCandidates As New Label
                 With totalNoOfCandidates
-                    ' Arithmetic binds tighter than &, so "- 0" is applied to the count before it
-                    ' is appended as text.
-                    .Text = "Total Number of candidates : " & noOfEmployees - 0
+                    .Text = "Total Number of candidates : " & noOfEmployees
                     .Size = New Point(237, 20)
                     .Location = New Point(6, 47)
                     .Font = segoeUI11.Font
@@ -310,8 +308,8 @@ Public Class userDashboard
                     slNoLoc = slNoLoc + 28
 
 
-                    Dim name As New Label
-                    With name
+                    Dim idLabel As New Label
+                    With idLabel
                         .Text = employeeID
                         .Location = New Point(userID, userIDLoc)
                         .Size = New Point(122, 20)
@@ -349,7 +347,7 @@ Public Class userDashboard
 
 
                     attendance.Controls.Add(slNoLabel)
-                    attendance.Controls.Add(name)
+                    attendance.Controls.Add(idLabel)
                     attendance.Controls.Add(fullName)
                     attendance.Controls.Add(attendanceCheckBox)
 
@@ -461,26 +459,26 @@ Public Class userDashboard
 
         ReDim employeeTimeSlots(employees.Length, timeSlots.Length)
 
-        Dim employeeFileName As String
-        employeeFileName = ""
+        Dim scheduleFileDay As String
+        scheduleFileDay = ""
 
         ' The weekday name is appended straight to the employee ID to form that day's schedule
         ' file name, for example the ID followed by "Monday".
         Select Case Date.Now.DayOfWeek
             Case DayOfWeek.Monday
-                employeeFileName = "Monday"
+                scheduleFileDay = "Monday"
             Case DayOfWeek.Tuesday
-                employeeFileName = "Tuesday"
+                scheduleFileDay = "Tuesday"
             Case DayOfWeek.Wednesday
-                employeeFileName = "Wednesday"
+                scheduleFileDay = "Wednesday"
             Case DayOfWeek.Thursday
-                employeeFileName = "Thursday"
+                scheduleFileDay = "Thursday"
             Case DayOfWeek.Friday
-                employeeFileName = "Friday"
+                scheduleFileDay = "Friday"
             Case DayOfWeek.Saturday
-                employeeFileName = "Saturday"
+                scheduleFileDay = "Saturday"
             Case DayOfWeek.Sunday
-                employeeFileName = "Sunday"
+                scheduleFileDay = "Sunday"
 
 
         End Select
@@ -490,12 +488,12 @@ Public Class userDashboard
         'Currently the program runs through a loop - which is extremely  inefficient (In terms of time complexity)
 
 
-        For indexOf = 0 To noOfEmployees - 1
+        For employeeIndex = 0 To noOfEmployees - 1
 
 
             ' There must be a file for each employee for the weekday Load runs on; a missing one
             ' makes OpenTextFileReader throw.
-            fileReader = My.Computer.FileSystem.OpenTextFileReader(Form1.localWorkingDirectory + "/schedule/" + employees(indexOf) + employeeFileName)
+            fileReader = My.Computer.FileSystem.OpenTextFileReader(Form1.localWorkingDirectory + "/schedule/" + employees(employeeIndex) + scheduleFileDay)
 
             ' initialises the total number of time slots 
 
@@ -510,13 +508,13 @@ Public Class userDashboard
             For counter = 0 To totalNoOfEmployeeTimeSlots
 
                 'cycles through every element and stores it accordingly
-                Dim loopHelperName = fileReader.ReadLine()
-                Dim loopHelperMain = fileReader.ReadLine()
+                Dim slotName = fileReader.ReadLine()
+                Dim slotEntry = fileReader.ReadLine()
 
-                If timeSlots.Contains(loopHelperName) = True Then
+                If timeSlots.Contains(slotName) = True Then
 
-                    ' stores the name of the substitute (loopHelperMain) into the employeeTimeSlots array
-                    employeeTimeSlots(indexOf, counter) = loopHelperMain
+                    ' stores the slot's entry into the employeeTimeSlots array
+                    employeeTimeSlots(employeeIndex, counter) = slotEntry
 
                 Else
                     ' The slot name isn't one of those in schedule/details. The message is shown,
@@ -558,7 +556,7 @@ Public Class userDashboard
         dateAndTimeObject = Date.Now()
 
         'date and time object being broken up
-        Dim localTime As String = dateAndTimeObject.Hour
+        Dim localHour As String = dateAndTimeObject.Hour
         Dim localMinute As String = dateAndTimeObject.Minute
 
 
@@ -613,9 +611,9 @@ Public Class userDashboard
         ' Minutes below 10 get a leading zero ("9 : 05"); the hour is never padded. The string is
         ' compared as a number through late conversion.
         If localMinute < 10 Then
-            currentTime.Text = localTime & " : 0" & localMinute
+            currentTime.Text = localHour & " : 0" & localMinute
         Else
-            currentTime.Text = localTime & " : " & localMinute
+            currentTime.Text = localHour & " : " & localMinute
         End If
 
     End Sub
@@ -651,27 +649,23 @@ Public Class userDashboard
     Public Sub submitRecordButton_Click(sender As Object, e As EventArgs)
 
 
-        Dim checklist As Boolean = True
-        Dim employeeIDs As String = ""
-        Dim trackIterator As Integer = 0
+        Dim everyonePresent As Boolean = True
+        Dim absenteeList As String = ""
         Dim noOfAbsents As Integer = 0
 
         For j = 0 To presence.Length - 1
             If presence(j) = False Then
-                checklist = False
+                everyonePresent = False
                 noOfAbsents = noOfAbsents + 1
-                ' trackIterator advances with j, so it indexes the same employee as presence(j).
-                employeeIDs = employeeIDs + employees(trackIterator) + " (Employee Name : " + employeeNames(trackIterator) + ")" + Environment.NewLine
+                absenteeList = absenteeList + employees(j) + " (Employee Name : " + employeeNames(j) + ")" + Environment.NewLine
             End If
-            trackIterator = trackIterator + 1
         Next
         Dim noOfPresents As Integer = noOfEmployees - noOfAbsents
 
-        Dim counter2 As Integer = 0
         ' With nobody absent there is nothing to confirm, and the day is filed straight away.
         Dim msgUserConfirmation As MsgBoxResult = vbYes
-        If checklist = False Then
-            msgUserConfirmation = MsgBox("Are you sure that the following employees are absent ?" + Environment.NewLine + employeeIDs, vbQuestion + vbCritical + vbYesNo)
+        If everyonePresent = False Then
+            msgUserConfirmation = MsgBox("Are you sure that the following employees are absent ?" + Environment.NewLine + absenteeList, vbQuestion + vbCritical + vbYesNo)
         End If
 
             If msgUserConfirmation = vbYes Then
@@ -691,12 +685,11 @@ Public Class userDashboard
                 'EMPLOYEES THAT ARE PRESENT SEPARATED BY LINES
 
                 fileCreator.WriteLine(Date.Now.Date())
-                ' CStr then "- 0" turns the count back into a number. This second line is the
-                ' total; showRecord, the records view and loadSchedule read it into
-                ' noOfPresentMembers and don't use it further.
-                fileCreator.WriteLine(CStr(noOfEmployees) - 0)
+                ' This second line is the total; showRecord, the records view and loadSchedule
+                ' read it into totalNoOfMembers and don't use it further.
+                fileCreator.WriteLine(noOfEmployees)
 
-                fileCreator.WriteLine(CStr(noOfAbsents))
+                fileCreator.WriteLine(noOfAbsents)
                 For attendanceIndex = 0 To employees.Length - 1
                     If presence(attendanceIndex) = False Then
                         fileCreator.WriteLine(employees(attendanceIndex))
@@ -705,10 +698,8 @@ Public Class userDashboard
 
                 'write the names of absent candidates then write the names of the present candidates
 
-                counter2 = 0
 
-
-                fileCreator.WriteLine(CStr(noOfPresents))
+                fileCreator.WriteLine(noOfPresents)
                 For i = 0 To employees.Length - 1
                     If presence(i) = True Then
                         fileCreator.WriteLine(employees(i))
@@ -729,9 +720,9 @@ Public Class userDashboard
 
     Public Sub changeAttendance(sender As Object, e As EventArgs)
 
-        Dim inquiredStudent As Object
+        Dim checkBoxName As Object
         ' Late-bound: sender is the MaterialCheckBox whose Name was set to ID + "attendance".
-        inquiredStudent = sender.name
+        checkBoxName = sender.name
         Dim attendanceIterator As Integer
         Dim loopVariable As String
 
@@ -739,7 +730,7 @@ Public Class userDashboard
         For attendanceIterator = 0 To noOfEmployees - 1
             loopVariable = employees(attendanceIterator)
 
-            If (loopVariable + "attendance") = inquiredStudent Then
+            If (loopVariable + "attendance") = checkBoxName Then
 
                 If sender.checked = False Then
 
@@ -775,7 +766,7 @@ Public Class userDashboard
 
         Dim totalNoOfCandidates As New Label
         With totalNoOfCandidates
-            .Text = "Total Number of candidates : " & noOfEmployees - 0
+            .Text = "Total Number of candidates : " & noOfEmployees
             .Size = New Point(237, 20)
             .Location = New Point(6, 47)
             .Font = segoeUI11.Font
@@ -786,12 +777,12 @@ Public Class userDashboard
         fileReader = My.Computer.FileSystem.OpenTextFileReader(Form1.localWorkingDirectory + "/attendance/" & Date.Now.DayOfYear & Date.Now.Year)
 
         Dim dateOfAttendance As String
-        Dim noOfPresentMembers As Integer
+        Dim totalNoOfMembers As Integer
         Dim noOfAbsentMembers As Integer
 
         Dim nameOfpresentMembers() As String
         dateOfAttendance = fileReader.ReadLine
-        noOfPresentMembers = fileReader.ReadLine()
+        totalNoOfMembers = fileReader.ReadLine()
         noOfAbsentMembers = fileReader.ReadLine()
 
         ' One spare slot is left as Nothing; Contains below compares against real IDs, so the
@@ -820,16 +811,16 @@ Public Class userDashboard
         End With
 
 
-        Dim tableUserIDLabel As New Label
-        With tableUserIDLabel
+        Dim tableEmployeeName As New Label
+        With tableEmployeeName
             .Text = "Name"
             .Location = New Point(355, 84)
             .Size = New Point(49, 20)
             .Font = segoeUI11.Font
         End With
 
-        Dim tableEmployeeName As New Label
-        With tableEmployeeName
+        Dim tableUserIDLabel As New Label
+        With tableUserIDLabel
             .Text = "ID"
             .Location = New Point(230, 84)
             .Size = New Point(24, 20)
@@ -847,8 +838,8 @@ Public Class userDashboard
         End With
 
         attendance.Controls.Add(tableSlNoLabel)
-        attendance.Controls.Add(tableEmployeeName)
         attendance.Controls.Add(tableUserIDLabel)
+        attendance.Controls.Add(tableEmployeeName)
         attendance.Controls.Add(tableEmployeeAttendance)
 
         Dim slNo = 164
@@ -889,8 +880,8 @@ Public Class userDashboard
             slNoIterator = slNoIterator + 1
             slNoLoc = slNoLoc + 28
 
-            Dim name As New Label
-            With name
+            Dim idLabel As New Label
+            With idLabel
                 .Text = employeeID
                 .Location = New Point(eid, eidLoc)
                 .Size = New Point(122, 20)
@@ -931,7 +922,7 @@ Public Class userDashboard
             attendanceBoxLoc = attendanceBoxLoc + 28
 
             attendance.Controls.Add(slNoLabel)
-            attendance.Controls.Add(name)
+            attendance.Controls.Add(idLabel)
             attendance.Controls.Add(fullName)
             attendance.Controls.Add(attendanceCheckBox)
 
@@ -953,7 +944,7 @@ Public Class userDashboard
         fileReader = My.Computer.FileSystem.OpenTextFileReader(Form1.localWorkingDirectory + "/attendance/" + recordFiles(recordsCombo.SelectedIndex))
 
         Dim dateOfAttendance As String
-        Dim noOfPresentMembers As Integer
+        Dim totalNoOfMembers As Integer
         Dim noOfAbsentMembers As Integer
 
         Dim nameOfAbsentMembers() As String
@@ -962,7 +953,7 @@ Public Class userDashboard
         Dim nameOfpresentMembers() As String
 
         dateOfAttendance = fileReader.ReadLine
-        noOfPresentMembers = fileReader.ReadLine()
+        totalNoOfMembers = fileReader.ReadLine()
         noOfAbsentMembers = fileReader.ReadLine()
 
         ReDim nameOfAbsentMembers(noOfAbsentMembers)
@@ -991,8 +982,8 @@ Public Class userDashboard
         End With
 
 
-        Dim tableUserIDLabel As New Label
-        With tableUserIDLabel
+        Dim tableEmployeeName As New Label
+        With tableEmployeeName
             .Text = "Name"
             .Location = New Point(355, 84)
             .Size = New Point(49, 20)
@@ -1000,8 +991,8 @@ Public Class userDashboard
             .Name = "tableCandidateName"
         End With
 
-        Dim tableEmployeeName As New Label
-        With tableEmployeeName
+        Dim tableUserIDLabel As New Label
+        With tableUserIDLabel
             .Text = "ID"
             .Location = New Point(230, 84)
             .Size = New Point(24, 20)
@@ -1020,8 +1011,8 @@ Public Class userDashboard
         End With
 
         recordPage.Controls.Add(tableSlNoLabel)
-        recordPage.Controls.Add(tableEmployeeName)
         recordPage.Controls.Add(tableUserIDLabel)
+        recordPage.Controls.Add(tableEmployeeName)
         recordPage.Controls.Add(tableEmployeeAttendance)
 
         Dim slNo = 164
@@ -1063,8 +1054,8 @@ Public Class userDashboard
             slNoIterator = slNoIterator + 1
             slNoLoc = slNoLoc + 28
 
-            Dim name As New Label
-            With name
+            Dim idLabel As New Label
+            With idLabel
                 .Text = employeeID
                 .Location = New Point(eid, eidLoc)
                 .Size = New Point(122, 20)
@@ -1108,7 +1099,7 @@ Public Class userDashboard
             attendanceBoxLoc = attendanceBoxLoc + 28
 
             recordPage.Controls.Add(slNoLabel)
-            recordPage.Controls.Add(name)
+            recordPage.Controls.Add(idLabel)
             recordPage.Controls.Add(fullName)
             recordPage.Controls.Add(attendanceCheckBox)
 
@@ -1131,11 +1122,11 @@ Public Class userDashboard
 
         ' The icon's Name is "employee_slot_entry" as built in loadSchedule; an underscore inside
         ' any part shifts the fields.
-        Dim ComputeStudentData = sender.name.split("_")
+        Dim iconNameFields = sender.name.split("_")
 
-        employeeToBeSubstituted = ComputeStudentData(0)
-        timeSlotOfTheEmployee = ComputeStudentData(1)
-        timeSlotDetails = ComputeStudentData(2)
+        employeeToBeSubstituted = iconNameFields(0)
+        timeSlotOfTheEmployee = iconNameFields(1)
+        timeSlotDetails = iconNameFields(2)
 
         Dim freeEmployeeExists As Boolean
         freeEmployeeExists = False
@@ -1153,7 +1144,7 @@ Public Class userDashboard
             MsgBox("Unfortunately, there are no free employees available for this Time Slot", vbCritical + vbQuestion + vbOKCancel)
 
         Else
-            ComputeStudentData = Nothing
+            iconNameFields = Nothing
 
             Me.Visible = False
 
@@ -1202,7 +1193,6 @@ Public Class userDashboard
             ' a submit.
             scheduleTab.Controls.Clear()
 
-            Dim sat As Integer = 1
             'WELCOME LABEL
 
             Dim welcomeSchedule As New Label
@@ -1217,7 +1207,7 @@ Public Class userDashboard
             'Total Number of Candidates STARTS
             Dim totalNoOfCandidates As New Label
             With totalNoOfCandidates
-                .Text = "Total Number of candidates : " & noOfEmployees - 0
+                .Text = "Total Number of candidates : " & noOfEmployees
                 .Size = New Point(237, 20)
                 .Location = New Point(6, 47)
                 .Font = segoeUI11.Font
@@ -1256,8 +1246,8 @@ Public Class userDashboard
                 .Location = New Point(162, 91)
             End With
 
-            Dim tableEmployeeUsernameLabel As New Label
-            With tableEmployeeUsernameLabel
+            Dim tableAttendanceLabel As New Label
+            With tableAttendanceLabel
                 .Text = "Attendance"
                 .Font = segoeUI11.Font
                 .Name = "tableEmployeeUsernameLabel"
@@ -1268,7 +1258,7 @@ Public Class userDashboard
             scheduleTab.Controls.Add(tableSlNoLabel)
             scheduleTab.Controls.Add(tableEmployeeName)
             scheduleTab.Controls.Add(tableUsername)
-            scheduleTab.Controls.Add(tableEmployeeUsernameLabel)
+            scheduleTab.Controls.Add(tableAttendanceLabel)
 
             Dim timeSlotHeaderStartPointX As Integer = 358
             Dim timeSlotHeaderStartPointY As Integer = 91
@@ -1278,12 +1268,11 @@ Public Class userDashboard
                 Dim headerTimeSlot As New Label
                 ' Header width is 5 px per character; an 8-character slot name gets 40 px. Headers
                 ' step 100 px while cells step 98 px.
-                Dim counter As String = timeSlots(j).Length
 
                 With headerTimeSlot
                     .Text = timeSlots(j)
                     .Location = New Point(timeSlotHeaderStartPointX, timeSlotHeaderStartPointY)
-                    .Size = New Point(counter * 5, 20)
+                    .Size = New Point(timeSlots(j).Length * 5, 20)
                     .Font = segoeUI11.Font
                     .Name = "timeSlotHeader" & j
                 End With
@@ -1321,11 +1310,11 @@ Public Class userDashboard
                 sNoy = sNoy + 25
 
                 Dim employeeNameLabel As New Label
-                Dim name1 As New ToolTip
+                Dim nameToolTip As New ToolTip
 
 
                 'tool tip property
-                name1.SetToolTip(employeeNameLabel, employeeNames(j))
+                nameToolTip.SetToolTip(employeeNameLabel, employeeNames(j))
                 With employeeNameLabel
                     .Text = employeeFirstName(j)
                     .Location = New Point(empNo, empNoy)
@@ -1349,9 +1338,9 @@ Public Class userDashboard
 
                 scheduleTab.Controls.Add(usernameLabel)
 
-                Dim recordLabelCompute As New Label
+                Dim attendanceLabel As New Label
 
-                With recordLabelCompute
+                With attendanceLabel
                     .Size = New Point(60, 20)
                     .Location = New Point(attendanceIndicatorX, attendanceIndicatorY)
                     .Font = segoeUI11.Font
@@ -1360,13 +1349,13 @@ Public Class userDashboard
                 'CHECKS OF ATTENDANCE
                 fileReader = My.Computer.FileSystem.OpenTextFileReader(Form1.localWorkingDirectory + "/attendance/" & Date.Now.DayOfYear & Date.Now.Year)
                 Dim dateOfAttendance As String
-                Dim noOfPresentMembers As Integer
+                Dim totalNoOfMembers As Integer
                 Dim noOfAbsentMembers As Integer
 
 
                 dateOfAttendance = fileReader.ReadLine
 
-                noOfPresentMembers = fileReader.ReadLine
+                totalNoOfMembers = fileReader.ReadLine
 
                 noOfAbsentMembers = fileReader.ReadLine
 
@@ -1390,24 +1379,24 @@ Public Class userDashboard
                 fileReader.Close()
 
                 If presentCandidates.Contains(employees(j)) Then
-                    recordLabelCompute.Text = "Present"
-                    recordLabelCompute.ForeColor = Color.Green
+                    attendanceLabel.Text = "Present"
+                    attendanceLabel.ForeColor = Color.Green
 
                 ElseIf absentCandidates.Contains(employees(j)) Then
-                    recordLabelCompute.Text = "Absent"
-                    recordLabelCompute.ForeColor = Color.Red
+                    attendanceLabel.Text = "Absent"
+                    attendanceLabel.ForeColor = Color.Red
                 Else
-                    recordLabelCompute.Text = "Unknown"
+                    attendanceLabel.Text = "Unknown"
                     ' Marks an employee listed in neither part of today's file, such as one added
                     ' after it was filed.
-                    recordLabelCompute.ForeColor = Color.Yellow
+                    attendanceLabel.ForeColor = Color.Yellow
 
                 End If
 
 
                 attendanceIndicatorY = attendanceIndicatorY + 25
 
-                scheduleTab.Controls.Add(recordLabelCompute)
+                scheduleTab.Controls.Add(attendanceLabel)
 
             Next
 
@@ -1479,10 +1468,10 @@ Public Class userDashboard
             'Fetches the respective time slot of the employee
             For j1 = 0 To timeSlots.Length - 1
                 For j = 0 To employees.Length - 1
-                    Dim TimeSlotDetails As New Label
+                    Dim timeSlotLabel As New Label
 
                     'EMPLOYEES
-                    With TimeSlotDetails
+                    With timeSlotLabel
                         .Text = employeeTimeSlots(j, j1)
                         .Font = segoeUI11.Font
                         .Location = New Point(timeSlotX, timeSlotY)
@@ -1490,14 +1479,10 @@ Public Class userDashboard
                         .Name = "timeSlotLabel" & employees(j)
                     End With
 
-                    ' This tool tips and the fact that the employees' index is fetched 
-                    Dim employeeIndex As Integer
-                    employeeIndex = j
-
                     ' An absent employee with a lesson (anything but "FREE") gets a red cell and a
                     ' clickable icon.
-                    If absentCandidates.Contains(employees(employeeIndex)) And UCase(employeeTimeSlots(employeeIndex, j1)) <> "FREE" Then
-                        TimeSlotDetails.ForeColor = Color.Red
+                    If absentCandidates.Contains(employees(j)) And UCase(employeeTimeSlots(j, j1)) <> "FREE" Then
+                        timeSlotLabel.ForeColor = Color.Red
 
                         Dim editIcon As New PictureBox
 
@@ -1507,23 +1492,23 @@ Public Class userDashboard
                             .Size = New Point(20, 20)
                             .Cursor = Cursors.Hand
                             ' Read back by absentTimeSlot_Click, which splits it on "_".
-                            .Name = employees(employeeIndex) & "_" & timeSlots(j1) & "_" & employeeTimeSlots(employeeIndex, j1)
+                            .Name = employees(j) & "_" & timeSlots(j1) & "_" & employeeTimeSlots(j, j1)
 
                         End With
                         ' For a flagged cell, employeeTimeSlots holds the substitute's ID, set
                         ' above, so the icon's Name becomes that ID for editIconPicBox_Click to
                         ' look up.
-                        If isSubstituted(Array.IndexOf(employees, employees(employeeIndex)), Array.IndexOf(timeSlots, timeSlots(j1))) = True Then
+                        If isSubstituted(Array.IndexOf(employees, employees(j)), Array.IndexOf(timeSlots, timeSlots(j1))) = True Then
                             'means that the employee is substituted
                             editIcon.Image = My.Resources.questionMark
-                            editIcon.Name = employeeTimeSlots(Array.IndexOf(employees, employees(employeeIndex)), Array.IndexOf(timeSlots, timeSlots(j1)))
+                            editIcon.Name = employeeTimeSlots(Array.IndexOf(employees, employees(j)), Array.IndexOf(timeSlots, timeSlots(j1)))
                             'CHANGE THE MESSAGE
-                            TimeSlotDetails.Text = "Substituted"
-                            TimeSlotDetails.ForeColor = Color.Green
-                            TimeSlotDetails.Size = New Point(84, 20)
+                            timeSlotLabel.Text = "Substituted"
+                            timeSlotLabel.ForeColor = Color.Green
+                            timeSlotLabel.Size = New Point(84, 20)
                             ' Shifted 15 px left and widened to 84 px so "Substituted" fits beside
                             ' the icon.
-                            TimeSlotDetails.Location = New Point(timeSlotX - 15, timeSlotY)
+                            timeSlotLabel.Location = New Point(timeSlotX - 15, timeSlotY)
                             AddHandler editIcon.Click, AddressOf editIconPicBox_Click
 
                         Else
@@ -1537,7 +1522,7 @@ Public Class userDashboard
                     End If
 
                     If presentCandidates.Contains(employees(j)) And UCase(employeeTimeSlots(j, j1)) = "FREE" Then
-                        TimeSlotDetails.ForeColor = Color.Green
+                        timeSlotLabel.ForeColor = Color.Green
                     End If
 
                     If presentCandidates.Contains(employees(j)) Then
@@ -1548,10 +1533,10 @@ Public Class userDashboard
 
                     End If
 
-                    Dim name1 As New ToolTip
+                    Dim entryToolTip As New ToolTip
 
-                    name1.SetToolTip(TimeSlotDetails, employeeTimeSlots(j, j1))
-                    scheduleTab.Controls.Add(TimeSlotDetails)
+                    entryToolTip.SetToolTip(timeSlotLabel, employeeTimeSlots(j, j1))
+                    scheduleTab.Controls.Add(timeSlotLabel)
 
                     timeSlotY = timeSlotY + 25
 
