@@ -15,29 +15,24 @@ Public Class subSubstituteAssigner
     Dim fileReader As StreamReader
     Dim fileWriter As StreamWriter
 
-    Dim boomboom As Integer = 0
-
     Dim employeeAttendance = userDashboard.employeeAttendance
-    Dim timeSlotOfTheEmployee2 As Integer = substituteAssigner.timeSlotIndex
+    Dim timeSlotIndex As Integer = substituteAssigner.timeSlotIndex
 
     Dim employeeFirstName = userDashboard.employeeFirstName
     Dim employeeToBeSubstituted = userDashboard.employeeToBeSubstituted
     Dim employeeSecondName = userDashboard.employeeSecondName
-    Dim subSubstitute_timeSlotString = userDashboard.timeSlotOfTheEmployee
+    Dim timeSlotOfTheEmployee = userDashboard.timeSlotOfTheEmployee
 
 
     'controls to be deleted
     Dim controlsToBeDeleted() As Control
     Dim listView1
 
-
-    Dim count As Integer = 0
-
     Public Sub subSubstituteAssigner_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Re-read on Load because the field initializer ran when the form was constructed. This
         ' picks up the slot chosen since then.
-        timeSlotOfTheEmployee2 = substituteAssigner.timeSlotIndex
-        timeSlotStringLabel.Text = "Free employees available from : " + subSubstitute_timeSlotString
+        timeSlotIndex = substituteAssigner.timeSlotIndex
+        timeSlotStringLabel.Text = "Free employees available from : " + timeSlotOfTheEmployee
 
         'create a list to print the usernames and names of all the free employees at the timeslot
         'with a SELECT button with the name tag as the username
@@ -116,7 +111,7 @@ Public Class subSubstituteAssigner
         ' marked present, get a row.
         For i2 = 0 To employees.length - 1
             'DO NOT PLAY WITH THIS CODE
-            If ((UCase(employeeTimeSlots(i2, timeSlotOfTheEmployee2)) = "FREE") And (employeeAttendance(i2) = True)) Then
+            If ((UCase(employeeTimeSlots(i2, timeSlotIndex)) = "FREE") And (employeeAttendance(i2) = True)) Then
                 Dim serialNumberForFreeLabel As Label = New Label
                 With serialNumberForFreeLabel
                     ' srnoOfTheLabel counts listed rows only, so three free employees at indexes
@@ -177,37 +172,36 @@ Public Class subSubstituteAssigner
     Public Sub assignSubstitute(sender As Object, e As EventArgs)
 
         'This is used to catch the username for which we are pressing the select button
-        Dim x As Object = sender.name
-        substituteEmployeeUsername = x
+        Dim substituteUsername As Object = sender.name
+        substituteEmployeeUsername = substituteUsername
 
 
         'creating the messagebox to confirm the user to assign someone as a substitute
-        Dim y As Integer
+        Dim substituteIndex As Integer
 
         ' employees, employeeFirstName and employeeSecondName are parallel arrays, so this index
         ' selects the same person in all three.
-        y = Array.IndexOf(employees, x)
+        substituteIndex = Array.IndexOf(employees, substituteUsername)
 
-        Dim ynResult = MsgBox("Assign " + x + " as a substitute for " + employeeToBeSubstituted + " at the time slot " + subSubstitute_timeSlotString + " ?", vbYesNo + vbQuestion, "CYLEREL OrganizeIT")
+        Dim ynResult = MsgBox("Assign " + substituteUsername + " as a substitute for " + employeeToBeSubstituted + " at the time slot " + timeSlotOfTheEmployee + " ?", vbYesNo + vbQuestion, "CYLEREL OrganizeIT")
 
         If (ynResult = vbYes) Then
             'display the details of the substitute employee in labels on the substituteAssigner form
 
-            substituteAssigner.substituteNameLabel.Text = "Name : " + employeeFirstName(y) + " " + employeeSecondName(y)
-            substituteAssigner.substituteUsernameLabel.Text = "Username : " + x
+            substituteAssigner.substituteNameLabel.Text = "Name : " + employeeFirstName(substituteIndex) + " " + employeeSecondName(substituteIndex)
+            substituteAssigner.substituteUsernameLabel.Text = "Username : " + substituteUsername
             ' Stores the employee's index in employees, as text, in the label's Name.
-            substituteAssigner.substituteUsernameLabel.Name = Array.IndexOf(employees, x)
+            substituteAssigner.substituteUsernameLabel.Name = Array.IndexOf(employees, substituteUsername)
 
             'we open the file of the substituteEmployee
-            fileReader = My.Computer.FileSystem.OpenTextFileReader(Form1.localWorkingDirectory + "/employees/" + x)
+            fileReader = My.Computer.FileSystem.OpenTextFileReader(Form1.localWorkingDirectory + "/employees/" + substituteUsername)
 
             'take the line of the occupation of the substitute employee
-            Dim substituteEmployeeNameLine As String
             ' The first three lines of the employee file are skipped. Lines four, five and six
             ' must be occupation, contact number and e-mail, in that order.
-            substituteEmployeeNameLine = fileReader.ReadLine()
-            substituteEmployeeNameLine = fileReader.ReadLine()
-            substituteEmployeeNameLine = fileReader.ReadLine()
+            fileReader.ReadLine()
+            fileReader.ReadLine()
+            fileReader.ReadLine()
             substituteAssigner.substituteOccupationLabel.Text = "Occupation : " + fileReader.ReadLine()
             substituteAssigner.substituteContactNumberLabel.Text = "Contact Number : " + fileReader.ReadLine()
             substituteAssigner.substituteEmailLabel.Text = "Email : " + fileReader.ReadLine()
@@ -241,7 +235,7 @@ Public Class subSubstituteAssigner
         End If
     End Sub
 
-    Private Sub MaterialFlatButton1_Click(sender As Object, e As EventArgs) Handles switchSubstituteAssignerButton.Click
+    Private Sub switchSubstituteAssignerButton_Click(sender As Object, e As EventArgs) Handles switchSubstituteAssignerButton.Click
         Me.Visible = False
         Me.Controls.Remove(listView1)
         substituteAssigner.Visible = True

@@ -4,7 +4,7 @@ Public Class substituteAssigner
     Public Shared timeSlotIndex As Integer
     ''' <summary>
     ''' Field initializers run once per form instance, so these hold userDashboard's values as of
-    ''' construction; timeSlotOfTheEmployee2, employeeToBeSubstituted and timeSlotDetails are
+    ''' construction; timeSlotOfTheEmployee, employeeToBeSubstituted and timeSlotDetails are
     ''' re-read on Load, since the hidden form is reused for each substitution.
     ''' </summary>
     Dim employees As Object = userDashboard.employees
@@ -17,16 +17,15 @@ Public Class substituteAssigner
     Dim absentEmployees As String() = userDashboard.absentEmployees
 
     Dim substituteEmployees As Object = userDashboard.substituteEmployees
-    Dim substitute As String
 
-    Dim timeSlotOfTheEmployee2 As String = userDashboard.timeSlotOfTheEmployee
+    Dim timeSlotOfTheEmployee As String = userDashboard.timeSlotOfTheEmployee
 
     Dim timeSlots As Object = userDashboard.timeSlots
     Dim timeSlotDetails As String = userDashboard.timeSlotDetails
     Dim timeSlotDetailsArray As String()
 
     Public Sub substituteAssigner_Load(sender As Object, e As EventArgs) Handles Me.Load
-        timeSlotOfTheEmployee2 = userDashboard.timeSlotOfTheEmployee
+        timeSlotOfTheEmployee = userDashboard.timeSlotOfTheEmployee
         employeeToBeSubstituted = userDashboard.employeeToBeSubstituted
         timeSlotDetails = userDashboard.timeSlotDetails
 
@@ -102,7 +101,7 @@ Public Class substituteAssigner
     Private Sub substituteAssignButton_Click(sender As Object, e As EventArgs) Handles substituteAssignButton.Click
 
         ' Stored in the shared field before the picker opens.
-        timeSlotIndex = Array.IndexOf(timeSlots, timeSlotOfTheEmployee2)
+        timeSlotIndex = Array.IndexOf(timeSlots, timeSlotOfTheEmployee)
 
         Me.Visible = False
         subSubstituteAssigner.Visible = True
@@ -114,7 +113,6 @@ Public Class substituteAssigner
 
     Private Sub assignSubstituteButton_Click(sender As Object, e As EventArgs) Handles assignSubstituteButton.Click
 
-        Dim substitute As String = substituteUsernameLabel.Name
         substituteEmployees(Array.IndexOf(employees, employeeToBeSubstituted), Array.IndexOf(timeSlots, userDashboard.timeSlotOfTheEmployee)) = subSubstituteAssigner.substituteEmployeeUsername
 
         ' The key is the day of year followed by the year, unpadded: day 45 gives "45" then the
