@@ -63,15 +63,15 @@ Public Class accountCreator
                 End With
                 page_2.Controls.Add(page2Header)
 
-                Dim page2SedondHeader As New Label
-                With page2SedondHeader
+                Dim page2SecondHeader As New Label
+                With page2SecondHeader
                     .Text = "Please enter the name of the candidates..."
                     .Size = New Point(251, 17)
                     .Location = New Point(10, 48)
                     .Name = "page2SecondHeader"
                     .Font = segoeUI10.Font
                 End With
-                page_2.Controls.Add(page2SedondHeader)
+                page_2.Controls.Add(page2SecondHeader)
 
                 isError = False
                 errors = ""
@@ -122,8 +122,8 @@ Public Class accountCreator
                     ' The first row sits at y = 144, just under the column headers at 124. Each
                     ' row adds 25, so row 3 is at 194.
                     Dim y As Integer = 144
-                    Dim page3SnNoLabel As New Label
-                    With page3SnNoLabel
+                    Dim page2SlNoLabel As New Label
+                    With page2SlNoLabel
                         .Text = "Sl. No"
                         .Size = New Point(48, 20)
                         .Location = New Point(152, 124)
@@ -136,8 +136,8 @@ Public Class accountCreator
                         .Size = New Point(128, 20)
                         .Font = segoeUI11.Font
                     End With
-                    Dim page2SecondsNameLabel As New Label
-                    With page2SecondsNameLabel
+                    Dim page2SecondNameLabel As New Label
+                    With page2SecondNameLabel
                         .Text = "Second Name"
                         .Location = New Point(360, 124)
                         .Size = New Point(128, 20)
@@ -157,30 +157,30 @@ Public Class accountCreator
                         .Size = New Point(128, 20)
                         .Font = segoeUI11.Font
                     End With
-                    Dim page3GoodJob As New Label
-                    With page3GoodJob
+                    Dim page2GoodJob As New Label
+                    With page2GoodJob
                         .Text = "Almost Done..."
                         .Location = New Point(6, 3)
                         .Size = New Point(194, 40)
                         .Font = segoeUI22.Font
                     End With
-                    page_2.Controls.Add(page3GoodJob)
+                    page_2.Controls.Add(page2GoodJob)
 
-                    Dim page3EnterEmp As New Label
-                    With page3EnterEmp
+                    Dim page2EnterEmp As New Label
+                    With page2EnterEmp
                         .Text = "Please enter the name of the candidates..."
                         .Location = New Point(10, 48)
                         .Size = New Point(208, 25)
                         .Font = segoeUI10.Font
                     End With
-                    page_2.Controls.Add(page3EnterEmp)
+                    page_2.Controls.Add(page2EnterEmp)
 
                     ' With zero employees this loop never runs. No rows and no column headers are
                     ' added, and step 2 then passes with nothing to check.
                     For i As Integer = 0 To noOfEmployees - 1
                         'Declaring  Labels
-                        Dim employeeNameLabel As New Label
-                        With employeeNameLabel
+                        Dim serialNumberLabel As New Label
+                        With serialNumberLabel
                             .Text = i + 1
                             .Location = New Point(176, y)
                             .Size = New Point(24, 20)
@@ -215,17 +215,17 @@ Public Class accountCreator
                             .Name = "employeeDesignation" & i
                         End With
                         With page_2.Controls
-                            .Add(employeeNameLabel)
+                            .Add(serialNumberLabel)
                             .Add(employeeFirstNameTextBox)
                             .Add(employeeSecondNameTextBox)
                             .Add(employeeUsernameTextbox)
                             .Add(employeeDesignationTextBox)
                             ' The header labels are created once but added on every pass of the
                             ' loop.
-                            .Add(page3SnNoLabel)
+                            .Add(page2SlNoLabel)
                             .Add(page2DesignationLabel)
                             .Add(page2FirstNameLabel)
-                            .Add(page2SecondsNameLabel)
+                            .Add(page2SecondNameLabel)
                             .Add(page2UsernameLabel)
                         End With
                         y += 25
@@ -330,14 +330,14 @@ Public Class accountCreator
                     End With
                     page_4.Controls.Add(fromLabel)
 
-                    Dim HiphenLabell As New Label
-                    With HiphenLabell
+                    Dim hyphenLabel As New Label
+                    With hyphenLabel
                         .Text = "-"
                         .Location = New Point(330, 67)
                         .Size = New Point(13, 18)
                         .Font = microsoftSansSerif11.Font
                     End With
-                    page_4.Controls.Add(HiphenLabell)
+                    page_4.Controls.Add(hyphenLabel)
 
                     Dim toLabel = New Label
                     With toLabel
@@ -355,10 +355,10 @@ Public Class accountCreator
                     Dim timeSlotLabelY As Integer = 94
                     Dim fromTimeBoxX As Integer = 188
                     Dim fromTimeBoxY As Integer = 94
-                    Dim toTimeboXX As Integer = 426
+                    Dim toTimeBoxX As Integer = 426
                     Dim toTimeBoxY As Integer = 94
-                    Dim hiphenX As Integer = 330
-                    Dim hiphenY As Integer = 94
+                    Dim hyphenX As Integer = 330
+                    Dim hyphenY As Integer = 94
                     For i As Integer = 0 To noOfTimeSlots - 1
                         Dim timeSlotLabel As New Label
                         With timeSlotLabel
@@ -381,20 +381,20 @@ Public Class accountCreator
                         End With
                         fromTimeBoxY += 33
 
-                        Dim hiphen As New Label
-                        With hiphen
+                        Dim hyphen As New Label
+                        With hyphen
                             .Text = "-"
                             .Font = microsoftSansSerif11.Font
-                            .Location = New Point(hiphenX, hiphenY)
+                            .Location = New Point(hyphenX, hyphenY)
                             .Size = New Point(13, 18)
                         End With
-                        page_4.Controls.Add(hiphen)
-                        hiphenY += 33
+                        page_4.Controls.Add(hyphen)
+                        hyphenY += 33
 
                         Dim toTimeBox As New MaterialSkin.Controls.MaterialSingleLineTextField
                         With toTimeBox
                             .Name = "timeSlotTo_" & i
-                            .Location = New Point(toTimeboXX, toTimeBoxY)
+                            .Location = New Point(toTimeBoxX, toTimeBoxY)
                             .Size = New Point(81, 23)
                         End With
                         page_4.Controls.Add(fromTimeBox)
