@@ -42,10 +42,10 @@ Public Class updateWizard
         End Try
 
         fileReader = My.Computer.FileSystem.OpenTextFileReader(Environment.ExpandEnvironmentVariables("%TEMP%") & "/organizeITlatestVersion")
-        Dim VERSION = fileReader.ReadLine
+        Dim servedVersion = fileReader.ReadLine
         updateBuildDate = fileReader.ReadLine
         fileReader.Close()
-        Double.TryParse(VERSION, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, latestVersion)
+        Double.TryParse(servedVersion, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, latestVersion)
 
         fileReader = My.Computer.FileSystem.OpenTextFileReader(Environment.ExpandEnvironmentVariables("%TEMP%") & "/OrganizeITupdateChangeLog")
         Dim changeLogLines As Integer = fileReader.ReadLine
