@@ -162,40 +162,23 @@ Public Class substituteAssigner
 
             fileReader.Close()
             substituteEmployees(Array.IndexOf(employees, employeeToBeSubstituted), Array.IndexOf(timeSlots, userDashboard.timeSlotOfTheEmployee)) = subSubstituteAssigner.substituteEmployeeUsername
-
-            ' Truncates the existing file; Dispose releases the handle before the writer opens it.
-            IO.File.Create(Form1.localWorkingDirectory + "/explicitSchedule/" + todayDate).Dispose()
-
-            fileWriter = My.Computer.FileSystem.OpenTextFileWriter(Form1.localWorkingDirectory + "/explicitSchedule/" + todayDate, False)
-            fileWriter.WriteLine(timeSlots.length - 1)
-            fileWriter.WriteLine(employees.length - 1)
-            For x = 0 To timeSlots.length - 1
-                fileWriter.WriteLine(timeSlots(x))
-                For y = 0 To employees.length - 1
-                    fileWriter.WriteLine(employees(y))
-                    ' For a duplicated username this looks up its first occurrence.
-                    fileWriter.WriteLine(substituteEmployees(Array.IndexOf(employees, employees(y)), Array.IndexOf(timeSlots, timeSlots(x))))
-                Next
-            Next
-            fileWriter.Close()
-
-        Else
-            IO.File.Create(Form1.localWorkingDirectory + "/explicitSchedule/" + todayDate).Dispose()
-
-            fileWriter = My.Computer.FileSystem.OpenTextFileWriter(Form1.localWorkingDirectory + "/explicitSchedule/" + todayDate, False)
-            fileWriter.WriteLine(timeSlots.length - 1)
-            fileWriter.WriteLine(employees.length - 1)
-            ' This loop reuses the shared timeSlotIndex, so afterwards it no longer holds the
-            ' chosen slot.
-            For timeSlotIndex = 0 To timeSlots.length - 1
-                fileWriter.WriteLine(timeSlots(timeSlotIndex))
-                For x = 0 To employees.length - 1
-                    fileWriter.WriteLine(employees(x))
-                    fileWriter.WriteLine(substituteEmployees(Array.IndexOf(employees, employees(x)), Array.IndexOf(timeSlots, timeSlots(timeSlotIndex))))
-                Next
-            Next
-            fileWriter.Close()
         End If
+
+        ' Creates or empties the file; Dispose releases the handle before the writer opens it.
+        IO.File.Create(Form1.localWorkingDirectory + "/explicitSchedule/" + todayDate).Dispose()
+
+        fileWriter = My.Computer.FileSystem.OpenTextFileWriter(Form1.localWorkingDirectory + "/explicitSchedule/" + todayDate, False)
+        fileWriter.WriteLine(timeSlots.length - 1)
+        fileWriter.WriteLine(employees.length - 1)
+        For x = 0 To timeSlots.length - 1
+            fileWriter.WriteLine(timeSlots(x))
+            For y = 0 To employees.length - 1
+                fileWriter.WriteLine(employees(y))
+                ' For a duplicated username this looks up its first occurrence.
+                fileWriter.WriteLine(substituteEmployees(Array.IndexOf(employees, employees(y)), Array.IndexOf(timeSlots, timeSlots(x))))
+            Next
+        Next
+        fileWriter.Close()
 
         ' Saved in the same format as the schedule file name.
         My.Settings.explicitDate = DateTime.Now.DayOfYear & DateTime.Now.Year
